@@ -1,0 +1,27 @@
+Imports Microsoft.Win32
+Public Class Form1
+    Dim regkey As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall"
+    Private Sub btnExibir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExibir.Click
+        ' Clearing first keeps repeated clicks from appending duplicate names.
+        lstbAplicacoes.Items.Clear()
+        Dim total As Integer = 0
+        Using regkeyPC As RegistryKey = Registry.LocalMachine.OpenSubKey(regkey)
+            Dim query = From p In regkeyPC.GetSubKeyNames()
+                        Let app = regkeyPC.OpenSubKey(p).GetValue("DisplayName")
+                        Select New With {.Aplicacao = app}
+
+            For Each ProgramaInstalado In query
+                If (Not ProgramaInstalado.Aplicacao Is Nothing) Then
+                    lstbAplicacoes.Items.Add(ProgramaInstalado.Aplicacao)
+                End If
+                ' Counts every subkey, including ones with no DisplayName, so the label total can
+                ' exceed the number of list entries.
+                total = total + 1
+            Next
+
+        End Using
+
+        lblmsg.Text = total & " Aplicações instaladas "
+
+    End Sub
+End Class
