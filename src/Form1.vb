@@ -13,10 +13,8 @@ Public Class Form1
             For Each ProgramaInstalado In query
                 If (Not ProgramaInstalado.Aplicacao Is Nothing) Then
                     lstbAplicacoes.Items.Add(ProgramaInstalado.Aplicacao)
+                    total = total + 1
                 End If
-                ' Counts every subkey, including ones with no DisplayName, so the label total can
-                ' exceed the number of list entries.
-                total = total + 1
             Next
 
         End Using
