@@ -7,14 +7,16 @@ Public Class Form1
         Dim total As Integer = 0
         Using regkeyPC As RegistryKey = Registry.LocalMachine.OpenSubKey(regkey)
             Dim query = From p In regkeyPC.GetSubKeyNames()
-                        Let app = regkeyPC.OpenSubKey(p).GetValue("DisplayName")
-                        Select New With {.Aplicacao = app}
+                        Let subchave = regkeyPC.OpenSubKey(p)
+                        Let app = subchave.GetValue("DisplayName")
+                        Select New With {.Aplicacao = app, .Subchave = subchave}
 
             For Each ProgramaInstalado In query
                 If (Not ProgramaInstalado.Aplicacao Is Nothing) Then
                     lstbAplicacoes.Items.Add(ProgramaInstalado.Aplicacao)
                     total = total + 1
                 End If
+                ProgramaInstalado.Subchave.Close()
             Next
 
         End Using
